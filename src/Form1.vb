@@ -29,11 +29,6 @@ Public Class Form1
         'the next lines display the values as strings
         lblDaysLeft.Text = intDays.ToString
 
-        lblCash.Text = decCash.ToString("C")
-        lblMints.Text = decMints.ToString
-        lblChocolate.Text = decChocolate.ToString
-        lblGum.Text = decGum.ToString
-        lblBankBalance.Text = decBankBalance.ToString("C")
         decDebt = 1000
 
         'Gets you cash and no candy
@@ -41,6 +36,12 @@ Public Class Form1
         decMints = 0
         decChocolate = 0
         decGum = 0
+
+        lblCash.Text = decCash.ToString("C")
+        lblMints.Text = decMints.ToString
+        lblChocolate.Text = decChocolate.ToString
+        lblGum.Text = decGum.ToString
+        lblBankBalance.Text = decBankBalance.ToString("C")
 
         'this makes your location buttons visible
         btnClassroom.Visible = True
@@ -427,6 +428,9 @@ Public Class Form1
             decChocolate = 0
             decGum = 0
 
+            'resets the display of your cash
+            lblCash.Text = decCash
+
         End If
 
         picRybo.Visible = False ' turn off the picture
@@ -553,6 +557,9 @@ Public Class Form1
             decMints = 0 ' starting candy
             decChocolate = 0
             decGum = 0
+
+            'resets the display of your cash
+            lblCash.Text = decCash
 
         End If
 
@@ -788,12 +795,12 @@ Public Class Form1
         InterestRatePercentage = InterestRatePercentage * (0.01) 'converts to percentage
 
         'Next stanza handles actual borrowing transaction
-        lblDebt.Text = decDebt.ToString("C")
         Debt = txtBorrow.Text 'defines the inputed amount
         decCash = decCash + Debt 'Total Cash + Borrow amount
         ' The debt grows by the amount plus one charge at the current rate; for example, borrowing
         ' 200 at 2.05% adds 204.10. The charge is taken once here, not per day.
         decDebt = decDebt + (Debt * InterestRatePercentage) + Debt
+        lblDebt.Text = decDebt.ToString("C")
         lblCash.Text = decCash.ToString("c") 'Updates the label and then changes the text box
         txtBorrow.Text = "0"
 
