@@ -36,6 +36,12 @@ Public Class GameTests
         Ctl(name).Text = text
     End Sub
 
+    Private Sub Fill(boxes As String(), ParamArray counts As String())
+        For box = 0 To boxes.Length - 1
+            Fill(boxes(box), counts(box))
+        Next
+    End Sub
+
     ''' <summary>
     ''' Clicks a button; returns the text of each message box it showed, by caption. Under Mono a
     ''' message box is a modal form that keeps its text in the field msgbox_text.
@@ -71,10 +77,8 @@ Public Class GameTests
         Visit(name:="Player ")
     End Sub
 
-    Private Sub Buy(mints As String, chocolate As String, gum As String)
-        Fill("txtBuyMints", mints)
-        Fill("txtBuyChocolates", chocolate)
-        Fill("txtBuyGum", gum)
+    Private Sub Buy(ParamArray counts As String())
+        Fill(buyBoxes, counts)
         Press("btnBuy")
     End Sub
 
@@ -180,9 +184,7 @@ Public Class GameTests
     Public Sub Buy_OfAnyCandyCostingMoreThanTheCash_IsRefused_AndBuysNothing()
         Begin()
         For Each box In buyBoxes
-            Fill("txtBuyMints", "1")
-            Fill("txtBuyChocolates", "1")
-            Fill("txtBuyGum", "1")
+            Fill(buyBoxes, "1", "1", "1")
             Fill(box, "1000")
             Assert.True(Press("btnBuy").ContainsKey("No Candy on Credit"))
             Assert.Equal("$1,000.00", Ctl("lblCash").Text)
@@ -196,9 +198,7 @@ Public Class GameTests
         Begin()
         Buy("2", "2", "2")
         Dim cash = Money("lblCash")
-        Fill("txtSellMints", "1")
-        Fill("txtSellChocolate", "2")
-        Fill("txtSellGum", "1")
+        Fill(sellBoxes, "1", "2", "1")
         Press("btnSell")
         Assert.Equal(cash + Money("lblSellMintPrice") + 2 * Money("lblSellChocolatePrice") + Money("lblSellGumPrice"), Money("lblCash"))
         Assert.Equal({"1", "0", "1"}, Texts(held))
@@ -211,9 +211,7 @@ Public Class GameTests
         Buy("1", "1", "1")
         Dim cash = Ctl("lblCash").Text
         For Each box In sellBoxes
-            Fill("txtSellMints", "1")
-            Fill("txtSellChocolate", "1")
-            Fill("txtSellGum", "1")
+            Fill(sellBoxes, "1", "1", "1")
             Fill(box, "2")
             Assert.True(Press("btnSell").ContainsKey("It would be nice, but..."))
             Assert.Equal(cash, Ctl("lblCash").Text)
