@@ -85,6 +85,7 @@ Public Class GameTests
     Private ReadOnly buyBoxes As String() = {"txtBuyMints", "txtBuyChocolates", "txtBuyGum"}
     Private ReadOnly sellBoxes As String() = {"txtSellMints", "txtSellChocolate", "txtSellGum"}
     Private ReadOnly bankBoxes As String() = {"txtDeposit", "txtBorrow", "txtWithdraw"}
+    Private ReadOnly nineBoxes As String() = buyBoxes.Concat(sellBoxes).Concat(bankBoxes).ToArray()
     Private ReadOnly held As String() = {"lblMints", "lblChocolate", "lblGum"}
     Private ReadOnly locations As String() = {"btnClassroom", "btnLunchroom", "btnPlayground"}
 
@@ -96,7 +97,7 @@ Public Class GameTests
         Assert.Equal("31", Ctl("lblDaysLeft").Text)
         Assert.Equal("$1,000.00", Ctl("lblCash").Text)
         Assert.All(locations, Sub(location) Assert.True(Ctl(location).Visible))
-        Assert.All(Texts(buyBoxes.Concat(sellBoxes).Concat(bankBoxes).ToArray()), Sub(box) Assert.Equal("0", box))
+        Assert.All(Texts(nineBoxes), Sub(box) Assert.Equal("0", box))
     End Sub
 
     <Fact>
@@ -104,14 +105,14 @@ Public Class GameTests
         Begin()
         Buy("2", "0", "0")
         Visit()
-        For Each box In buyBoxes.Concat(sellBoxes).Concat(bankBoxes)
+        For Each box In nineBoxes
             Fill(box, "5")
         Next
         Fill("txtName", "Bob")
         Assert.Equal("31", Ctl("lblDaysLeft").Text)
         Assert.Equal("$1,000.00", Ctl("lblCash").Text)
         Assert.Equal({"0", "0", "0"}, Texts(held))
-        Assert.All(Texts(buyBoxes.Concat(sellBoxes).Concat(bankBoxes).ToArray()), Sub(box) Assert.Equal("0", box))
+        Assert.All(Texts(nineBoxes), Sub(box) Assert.Equal("0", box))
     End Sub
 
     <Fact>
@@ -243,12 +244,11 @@ Public Class GameTests
     <Fact>
     Public Sub ClearBoxes_ZeroesAllNineBoxes()
         Begin()
-        Dim boxes = buyBoxes.Concat(sellBoxes).Concat(bankBoxes).ToArray()
-        For Each box In boxes
+        For Each box In nineBoxes
             Fill(box, "7")
         Next
         Press("btnClearBoxes")
-        Assert.All(Texts(boxes), Sub(box) Assert.Equal("0", box))
+        Assert.All(Texts(nineBoxes), Sub(box) Assert.Equal("0", box))
     End Sub
 
     <Fact>
