@@ -87,8 +87,12 @@ Public Class Form1
             decChocolate = 0
             decGum = 0
 
-            'resets the display of your cash
+            'resets the display of your cash, bank balance and candy
             lblCash.Text = decCash
+            lblBankBalance.Text = decBankBalance.ToString("C")
+            lblMints.Text = "0"
+            lblChocolate.Text = "0"
+            lblGum.Text = "0"
 
         End If
 
@@ -428,8 +432,12 @@ Public Class Form1
             decChocolate = 0
             decGum = 0
 
-            'resets the display of your cash
+            'resets the display of your cash, bank balance and candy
             lblCash.Text = decCash
+            lblBankBalance.Text = decBankBalance.ToString("C")
+            lblMints.Text = "0"
+            lblChocolate.Text = "0"
+            lblGum.Text = "0"
 
         End If
 
@@ -558,8 +566,12 @@ Public Class Form1
             decChocolate = 0
             decGum = 0
 
-            'resets the display of your cash
+            'resets the display of your cash, bank balance and candy
             lblCash.Text = decCash
+            lblBankBalance.Text = decBankBalance.ToString("C")
+            lblMints.Text = "0"
+            lblChocolate.Text = "0"
+            lblGum.Text = "0"
 
         End If
 
@@ -724,7 +736,7 @@ Public Class Form1
         ' account variables to gather data
 
         Dim Amount, intInterestRate, TempstorageCash As Decimal
-        Dim strInterestRate, TempStorageAmount As String
+        Dim strInterestRate As String
 
 
         'empty box check
@@ -753,11 +765,6 @@ Public Class Form1
             ' interest earned
             Amount = TempstorageCash * (30 - intDays) * intInterestRate
 
-            TempStorageAmount = Amount
-
-            ' Only the first three characters of the interest are shown, so 20.50 shows as $20.00
-            ' and 123.45 as $123.00. The cash above already received the full amount.
-            Amount = TempStorageAmount.Substring(0, Math.Min(3, TempStorageAmount.Length))
             MessageBox.Show("You have earned " + Amount.ToString("c") + " in interest", "Interest")
 
             'subtracts the withdrawal from the bank balance
@@ -830,10 +837,9 @@ Public Class Form1
         'fills in the most mints you can afford
 
         Dim decMaxMint As Decimal = lblMintPrice.Text
-        ' Subtracting 0.5 before CInt's round-to-nearest makes this land on the whole count in
-        ' most cases. For example, 100 / 12.34 ≈ 8.10, less 0.5 is 7.60, and CInt gives 8. It uses
-        ' decCash, not the cash label.
-        txtBuyMints.Text = CInt((decCash / decMaxMint) - 0.5)
+        ' Int drops the fraction, so this is the whole count the cash buys. For example,
+        ' 100 / 12.34 ≈ 8.10 gives 8. It uses decCash, not the cash label.
+        txtBuyMints.Text = Int(decCash / decMaxMint)
 
     End Sub
 
@@ -841,7 +847,7 @@ Public Class Form1
         'fills in the most chocolate you can afford
 
         Dim decMaxChoc As Decimal = lblChocolatePrice.Text
-        txtBuyChocolates.Text = CInt((decCash / decMaxChoc) - 0.5)
+        txtBuyChocolates.Text = Int(decCash / decMaxChoc)
 
     End Sub
 
@@ -849,26 +855,26 @@ Public Class Form1
         'fills in the most gum you can afford
 
         Dim decMaxGum As Decimal = lblGumPrice.Text
-        txtBuyGum.Text = CInt((decCash / decMaxGum) - 0.5)
+        txtBuyGum.Text = Int(decCash / decMaxGum)
     End Sub
 
     Private Sub btnSellMaxMints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSellMaxMints.Click
         'fills in all the mints you have
-        txtSellMints.Text = CInt(decMints)
+        txtSellMints.Text = CInt(lblMints.Text)
 
 
     End Sub
 
     Private Sub btnSellMaxChoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSellMaxChoc.Click
         'fills in all the chocolate you have
-        txtSellChocolate.Text = CInt(decChocolate)
+        txtSellChocolate.Text = CInt(lblChocolate.Text)
 
     End Sub
 
     Private Sub btnSellMaxGum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSellMaxGum.Click
         'fills in all the gum you have
 
-        txtSellGum.Text = CInt(decGum)
+        txtSellGum.Text = CInt(lblGum.Text)
 
     End Sub
 

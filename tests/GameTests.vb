@@ -153,7 +153,7 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub EndOfMonth_AtEachLocation_ShowsCashPlusBank_AndResetsTheMonth()
+    Public Sub EndOfMonth_AtEachLocation_ShowsCashPlusBank_AndResetsTheMonth_OnTheLabelsToo()
         For Each location In locations
             Fill("txtName", location)
             Visit(location)
@@ -162,10 +162,14 @@ Public Class GameTests
             For day = 1 To 30
                 Visit(location)
             Next
+            Buy("1", "0", "0")
             Dim total = Money("lblCash") + Money("lblBankBalance")
             Dim shown = Press(location)
             Assert.EndsWith("You raised a total of " & total.ToString("c", en) & ".", shown("Time's Up!"))
             Assert.Equal(0D, Money("lblCash"))
+            Assert.Equal({"$0.00", "0", "0", "0"}, Texts({"lblBankBalance"}.Concat(held).ToArray()))
+            Fill("txtSellMints", "1")
+            Assert.True(Press("btnSell").ContainsKey("It would be nice, but..."))
             Visit(location)
             Assert.InRange(CInt(Ctl("lblDaysLeft").Text), 29, 30)
         Next
@@ -228,13 +232,17 @@ Public Class GameTests
             Press(candy.Item1)
             Dim price = Money(candy.Item3)
             Assert.InRange(1000D - CInt(Ctl(candy.Item2).Text) * price, 0D, price)
+            Fill(candy.Item3, "$200.00")
+            Press(candy.Item1)
+            Assert.Equal("5", Ctl(candy.Item2).Text)
         Next
     End Sub
 
     <Fact>
-    Public Sub MaxSell_FillsAllThatIsHeld()
+    Public Sub MaxSell_FillsAllThatIsHeld_AlsoAfterARefusedBuy()
         Begin()
         Buy("3", "2", "1")
+        Buy("0", "0", "1000")
         Press("btnSellMaxMints")
         Press("btnSellMaxChoc")
         Press("btnSellMaxGum")
@@ -274,19 +282,18 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub Withdraw_PaysTheBalanceBackWithInterestForTheDaysPassed()
+    Public Sub Withdraw_PaysTheAmountBackWithInterestForTheDaysPassed_AndShowsThatInterest()
         Begin()
         Fill("txtDeposit", "100")
         Press("btnDeposit")
         Visit()
         Visit()
         Dim cash = Money("lblCash")
-        Dim rate = Money("lblInterestRate") / 100
-        Fill("txtWithdraw", "100")
-        Dim shown = Press("btnWithdraw")
-        Assert.True(shown.ContainsKey("Interest"))
-        Assert.Equal(cash + 100 + 100 * (30 - CInt(Ctl("lblDaysLeft").Text)) * rate, Money("lblCash"))
-        Assert.Equal(0D, Money("lblBankBalance"))
+        Dim interest = 50 * (30 - CInt(Ctl("lblDaysLeft").Text)) * Money("lblInterestRate") / 100
+        Fill("txtWithdraw", "50")
+        Assert.Equal("You have earned " & interest.ToString("c", en) & " in interest", Press("btnWithdraw")("Interest"))
+        Assert.Equal(cash + 50 + interest, Money("lblCash"))
+        Assert.Equal(50D, Money("lblBankBalance"))
     End Sub
 
     <Fact>
