@@ -229,11 +229,20 @@ Public Class Form1
         Dim itmGum As Decimal
         itmGum = random_mintPrice_generator.Next(135, 205)
 
+        'empty box check; a count below zero is refused too
+        For Each box As TextBox In {txtBuyMints, txtBuyChocolates, txtBuyGum}
+            If Not IsNumeric(box.Text) OrElse CDec(box.Text) < 0 Then
+                MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+        Next
+
         ' reads back the cash value to a working copy
         decCash = lblCash.Text
 
-        ' Each check compares one item's cost with the whole cash; for example, 3 mints at 12.50
-        ' cost 37.50. A refusal clears all three buy boxes and nothing is bought.
+        ' Each check compares one item's cost with the cash left after the items checked before
+        ' it; for example, 3 mints at 12.50 cost 37.50, which leaves 962.50 of 1000 for the
+        ' chocolate. A refusal clears all three buy boxes and nothing is bought.
         If CDec(txtBuyMints.Text) * CDec(lblMintPrice.Text) > decCash Then
             MessageBox.Show("Dude, you don't have enough money!", "No Candy on Credit")
             txtBuyMints.Text = "0"
@@ -247,10 +256,10 @@ Public Class Form1
             Dim itmMintsCount As Decimal
             itmMintsCount = txtBuyMints.Text
             ' Until the counts are rebuilt below, decMints, decChocolate and decGum hold costs,
-            ' not quantities. The subtraction further down needs them in that role.
+            ' not quantities. The checks and the subtraction further down need them in that role.
             decMints = CDec(lblMintPrice.Text) * itmMintsCount
 
-            If CDec(txtBuyChocolates.Text) * CDec(lblChocolatePrice.Text) > decCash Then
+            If CDec(txtBuyChocolates.Text) * CDec(lblChocolatePrice.Text) > decCash - decMints Then
                 MessageBox.Show("Dude, you don't have enough money!", "No Candy on Credit")
                 txtBuyMints.Text = "0"
                 txtBuyChocolates.Text = "0"
@@ -263,7 +272,7 @@ Public Class Form1
                 itmChocolateCount = txtBuyChocolates.Text
                 decChocolate = CDec(lblChocolatePrice.Text) * itmChocolateCount
 
-                If CDec(txtBuyGum.Text) * CDec(lblGumPrice.Text) > decCash Then
+                If CDec(txtBuyGum.Text) * CDec(lblGumPrice.Text) > decCash - decMints - decChocolate Then
                     MessageBox.Show("Dude, you don't have enough money!", "No Candy on Credit")
                     txtBuyMints.Text = "0"
                     txtBuyChocolates.Text = "0"
@@ -321,6 +330,14 @@ Public Class Form1
         Dim itmGum As Decimal
         itmGum = random_mintPrice_generator.Next(135, 205)
 
+
+        'empty box check; a count below zero is refused too
+        For Each box As TextBox In {txtSellMints, txtSellChocolate, txtSellGum}
+            If Not IsNumeric(box.Text) OrElse CDec(box.Text) < 0 Then
+                MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+        Next
 
         ' sell code section '
 
@@ -695,7 +712,7 @@ Public Class Form1
         Dim intInterestRate As Decimal
 
         'empty box check
-        If txtDeposit.Text = "" Then
+        If Not IsNumeric(txtDeposit.Text) Then
             MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
@@ -715,6 +732,8 @@ Public Class Form1
 
             'updates balances
             decBankBalance = decBankBalance + CDec(txtDeposit.Text)
+            ' The days left when interest starts: each deposit's days left, weighted by its amount.
+            If decBankBalance > 0 Then intInterestDays = (intInterestDays * (decBankBalance - CDec(txtDeposit.Text)) + intDays * CDec(txtDeposit.Text)) / decBankBalance
             ' Accrues rate times deposit; for example, 200 at 2.05% adds 4.10.
             decInterestMoney = decInterestMoney + (intInterestRate * CDec(txtDeposit.Text))
 
@@ -724,8 +743,6 @@ Public Class Form1
             lblBankBalance.Text = decBankBalance.ToString("c")
 
             txtDeposit.Text = "0"
-
-            intInterestDays = intInterestDays + 1
         End If
 
 
@@ -740,7 +757,7 @@ Public Class Form1
 
 
         'empty box check
-        If txtWithdraw.Text = "" Then
+        If Not IsNumeric(txtWithdraw.Text) Then
             MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
@@ -757,13 +774,13 @@ Public Class Form1
             strInterestRate = lblInterestRate.Text
             intInterestRate = strInterestRate.Substring(0, 4)
             intInterestRate = intInterestRate * 0.01
-            ' Interest is amount × (30 − days left) × rate. With 20 days left, withdrawing 100 at
-            ' 2.05% pays 100 × 10 × 0.0205 = 20.50 on top of the 100. It uses the rate shown now,
-            ' not the one at deposit time.
-            decCash = (TempstorageCash * (30 - intDays) * intInterestRate) + TempstorageCash + decCash ' interest is paid for every day that has passed
+            ' Interest is amount × (days since the deposit) × rate. Deposited with 30 days left and
+            ' withdrawn with 20 left, 100 at 2.05% pays 100 × 10 × 0.0205 = 20.50 on top of the 100.
+            ' It uses the rate shown now, not the one at deposit time.
+            decCash = (TempstorageCash * (intInterestDays - intDays) * intInterestRate) + TempstorageCash + decCash ' interest is paid for every day since the deposit
 
             ' interest earned
-            Amount = TempstorageCash * (30 - intDays) * intInterestRate
+            Amount = TempstorageCash * (intInterestDays - intDays) * intInterestRate
 
             MessageBox.Show("You have earned " + Amount.ToString("c") + " in interest", "Interest")
 
@@ -782,7 +799,7 @@ Public Class Form1
 
     Private Sub btnBorrow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBorrow.Click
 
-        If txtBorrow.Text = "" Then
+        If Not IsNumeric(txtBorrow.Text) Then
             MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -816,7 +833,9 @@ Public Class Form1
     Private Sub btnPayDebts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPayDebts.Click
 
         ' The whole debt is paid at once from cash; there is no partial payment.
-        If decDebt > 0 Then
+        If decDebt > decCash Then
+            MessageBox.Show("Yeah right.  You don't have that much money.", "Stop Playin'", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf decDebt > 0 Then
 
             decCash = decCash - decDebt
             MessageBox.Show("Your debt of " & decDebt & " has been paid.", "Doesn't that feel good?", MessageBoxButtons.OK, MessageBoxIcon.Information)

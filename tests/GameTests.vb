@@ -186,11 +186,11 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub Buy_OfAnyCandyCostingMoreThanTheCash_IsRefused_AndBuysNothing()
+    Public Sub Buy_OfAnyCandyOrOfAllTogetherCostingMoreThanTheCash_IsRefused_AndBuysNothing()
         Begin()
-        For Each box In buyBoxes
-            Fill(buyBoxes, "1", "1", "1")
-            Fill(box, "1000")
+        Dim mostMints = CStr(Int(1000D / Money("lblMintPrice")))
+        For Each order In {({"1000", "1", "1"}), ({"1", "1000", "1"}), ({"1", "1", "1000"}), ({mostMints, "0", "1"})}
+            Fill(buyBoxes, order)
             Assert.True(Press("btnBuy").ContainsKey("No Candy on Credit"))
             Assert.Equal("$1,000.00", Ctl("lblCash").Text)
             Assert.Equal({"0", "0", "0"}, Texts(held))
@@ -201,12 +201,12 @@ Public Class GameTests
     <Fact>
     Public Sub Sell_PaysCountTimesPrice_AndLowersHoldings()
         Begin()
-        Buy("2", "2", "2")
+        Buy("2", "2", "1")
         Dim cash = Money("lblCash")
         Fill(sellBoxes, "1", "2", "1")
         Press("btnSell")
         Assert.Equal(cash + Money("lblSellMintPrice") + 2 * Money("lblSellChocolatePrice") + Money("lblSellGumPrice"), Money("lblCash"))
-        Assert.Equal({"1", "0", "1"}, Texts(held))
+        Assert.Equal({"1", "0", "0"}, Texts(held))
         Assert.Equal({"0", "0", "0"}, Texts(sellBoxes))
     End Sub
 
@@ -241,6 +241,8 @@ Public Class GameTests
     <Fact>
     Public Sub MaxSell_FillsAllThatIsHeld_AlsoAfterARefusedBuy()
         Begin()
+        Fill("txtBorrow", "1000")
+        Press("btnBorrow")
         Buy("3", "2", "1")
         Buy("0", "0", "1000")
         Press("btnSellMaxMints")
@@ -270,11 +272,12 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub BankBoxes_Empty_OrOverTheMoney_AreRefused()
+    Public Sub EntryBoxes_Empty_NotANumber_OrOverTheMoney_AreRefused()
         Begin()
-        For Each refusal In {("txtDeposit", "btnDeposit", "", "This isn't tough."), ("txtDeposit", "btnDeposit", "1000.01", "Stop Playin'"),
-                             ("txtWithdraw", "btnWithdraw", "", "This isn't tough."), ("txtWithdraw", "btnWithdraw", "1", "Stop Playin'"),
-                             ("txtBorrow", "btnBorrow", "", "This isn't tough.")}
+        For Each refusal In {("txtBuyChocolates", "btnBuy", "x", "This isn't tough."), ("txtSellGum", "btnSell", "", "This isn't tough."),
+                             ("txtDeposit", "btnDeposit", "", "This isn't tough."), ("txtDeposit", "btnDeposit", "x", "This isn't tough."), ("txtDeposit", "btnDeposit", "1000.01", "Stop Playin'"),
+                             ("txtWithdraw", "btnWithdraw", "", "This isn't tough."), ("txtWithdraw", "btnWithdraw", "x", "This isn't tough."), ("txtWithdraw", "btnWithdraw", "1", "Stop Playin'"),
+                             ("txtBorrow", "btnBorrow", "", "This isn't tough."), ("txtBorrow", "btnBorrow", "x", "This isn't tough.")}
             Fill(refusal.Item1, refusal.Item3)
             Assert.True(Press(refusal.Item2).ContainsKey(refusal.Item4), refusal.Item2 & " """ & refusal.Item3 & """")
             Assert.Equal({"$1,000.00", "$0.00", "$1,000.00"}, Texts("lblCash", "lblBankBalance", "lblDebt"))
@@ -282,14 +285,15 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub Withdraw_PaysTheAmountBackWithInterestForTheDaysPassed_AndShowsThatInterest()
+    Public Sub Withdraw_PaysTheAmountBackWithInterestForTheDaysSinceTheDeposit_AndShowsThatInterest()
         Begin()
+        Visit()
         Fill("txtDeposit", "100")
         Press("btnDeposit")
         Visit()
         Visit()
         Dim cash = Money("lblCash")
-        Dim interest = 50 * (30 - CInt(Ctl("lblDaysLeft").Text)) * Money("lblInterestRate") / 100
+        Dim interest = 50 * 2 * Money("lblInterestRate") / 100
         Fill("txtWithdraw", "50")
         Assert.Equal("You have earned " & interest.ToString("c", en) & " in interest", Press("btnWithdraw")("Interest"))
         Assert.Equal(cash + 50 + interest, Money("lblCash"))
