@@ -16,8 +16,8 @@ Public Class Form1
 
     ''' <summary>
     ''' This runs on every TextChanged of txtName, not on a button, so each keystroke in the name
-    ''' box restarts the game: 31 days, 1000 cash, 1000 debt, no candy and the entry boxes back to
-    ''' "0".
+    ''' box restarts the game: 31 days, 1000 cash, 1000 debt, no candy, an empty bank and the entry
+    ''' boxes back to "0".
     ''' </summary>
     Private Sub btnName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         'Made it so that when you write your name, it becomes visible, meaning you can instantly use characters without having to press three different buttons first.
@@ -33,6 +33,7 @@ Public Class Form1
 
         'Gets you cash and no candy
         decCash = 1000
+        decBankBalance = 0
         decMints = 0
         decChocolate = 0
         decGum = 0

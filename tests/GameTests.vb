@@ -101,16 +101,18 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub NameEntry_MidGame_RestartsDaysCashCandyAndBoxes()
+    Public Sub NameEntry_MidGame_RestartsDaysCashCandyBankAndBoxes()
         Begin()
         Buy("2", "0", "0")
+        Fill("txtDeposit", "100")
+        Press("btnDeposit")
         Visit()
         For Each box In nineBoxes
             Fill(box, "5")
         Next
         Fill("txtName", "Bob")
         Assert.Equal("31", Ctl("lblDaysLeft").Text)
-        Assert.Equal("$1,000.00", Ctl("lblCash").Text)
+        Assert.Equal({"$1,000.00", "$0.00"}, Texts("lblCash", "lblBankBalance"))
         Assert.Equal({"0", "0", "0"}, Texts(held))
         Assert.All(Texts(nineBoxes), Sub(box) Assert.Equal("0", box))
     End Sub
