@@ -216,6 +216,20 @@ Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' The empty box check of Buy and Sell: a box that is empty, no number or below zero shows the
+    ''' message and gives False, so the caller stops before anything changes.
+    ''' </summary>
+    Private Function CountsEntered(ByVal ParamArray boxes() As TextBox) As Boolean
+        For Each box As TextBox In boxes
+            If Not IsNumeric(box.Text) OrElse CDec(box.Text) < 0 Then
+                MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End If
+        Next
+        Return True
+    End Function
+
     Private Sub btnBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuy.Click
 
         Dim random_mintPrice_generator As New Random
@@ -230,13 +244,7 @@ Public Class Form1
         Dim itmGum As Decimal
         itmGum = random_mintPrice_generator.Next(135, 205)
 
-        'empty box check; a count below zero is refused too
-        For Each box As TextBox In {txtBuyMints, txtBuyChocolates, txtBuyGum}
-            If Not IsNumeric(box.Text) OrElse CDec(box.Text) < 0 Then
-                MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-        Next
+        If Not CountsEntered(txtBuyMints, txtBuyChocolates, txtBuyGum) Then Exit Sub 'empty box check
 
         ' reads back the cash value to a working copy
         decCash = lblCash.Text
@@ -332,13 +340,7 @@ Public Class Form1
         itmGum = random_mintPrice_generator.Next(135, 205)
 
 
-        'empty box check; a count below zero is refused too
-        For Each box As TextBox In {txtSellMints, txtSellChocolate, txtSellGum}
-            If Not IsNumeric(box.Text) OrElse CDec(box.Text) < 0 Then
-                MessageBox.Show("It's all about the cash money.  Put some numbers in.", "This isn't tough.", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Exit Sub
-            End If
-        Next
+        If Not CountsEntered(txtSellMints, txtSellChocolate, txtSellGum) Then Exit Sub 'empty box check
 
         ' sell code section '
 
