@@ -15,11 +15,10 @@ Public Class Form1
 #Region "GameCode"
 
     ''' <summary>
-    ''' This runs on every TextChanged of txtName, not on a button, so each keystroke in the name
-    ''' box restarts the game: 31 days, 1000 cash, 1000 debt, no candy, an empty bank and the entry
-    ''' boxes back to "0".
+    ''' Each keystroke in the name box restarts the game: 31 days, 1000 cash, 1000 debt, no candy,
+    ''' an empty bank and the entry boxes back to "0".
     ''' </summary>
-    Private Sub btnName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
+    Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         'Made it so that when you write your name, it becomes visible, meaning you can instantly use characters without having to press three different buttons first.
         lblName.Text = txtName.Text
         lblName.Visible = True 'Introduced visibility to a label.  This label tells you your name and won't let you change it.
