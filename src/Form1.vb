@@ -179,17 +179,14 @@ Public Class Form1
             ' Next(10, 35) gives 10 to 34 and Next(0, 99) gives 0 to 98 cents, so a mint costs
             ' 10.00 to 34.98. For example, 17 and 45 give 17.45.
             itmMint_wholenumbers = itmMint_wholenumbers + (itmMint_decimalnumbers * (0.01)) 'combine the whole number and the cents into one random price
-            Dim random_Chocolate_generator As New Random
             Dim itmChoc As Decimal
             itmChoc = random_mintPrice_generator.Next(70, 240)
-            Dim random_Chocolate_cent_generator As New Random
             Dim itmChoc_decimal As Decimal
             itmChoc_decimal = random_mintPrice_cent_generator.Next(0, 99)
 
             ' Same scheme: chocolate runs from 70.00 to 239.98.
             itmChoc = itmChoc + (itmChoc_decimal * (0.01)) 'combine the whole number and the cents into one random price
 
-            Dim random_Gum_generator As New Random
             Dim itmGum As Decimal
             itmGum = random_mintPrice_generator.Next(200, 450)
             Dim random_Gum_cent_generator As New Random
@@ -230,18 +227,6 @@ Public Class Form1
     End Function
 
     Private Sub btnBuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuy.Click
-
-        Dim random_mintPrice_generator As New Random
-        Dim itmMint_wholenumbers As Decimal
-        itmMint_wholenumbers = random_mintPrice_generator.Next(10, 35)
-
-        Dim random_Chocolate_generator As New Random
-        Dim itmChoc As Decimal
-        itmChoc = random_mintPrice_generator.Next(70, 120)
-
-        Dim random_Gum_generator As New Random
-        Dim itmGum As Decimal
-        itmGum = random_mintPrice_generator.Next(135, 205)
 
         If Not CountsEntered(txtBuyMints, txtBuyChocolates, txtBuyGum) Then Exit Sub 'empty box check
 
@@ -324,20 +309,6 @@ Public Class Form1
 
     Private Sub btnSell_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSell.Click
         'you can't sell more than you have, so there are a few sets of "else if's" to catch that.
-
-        Dim random_mintPrice_generator As New Random
-        Dim itmMint_wholenumbers As Decimal
-        itmMint_wholenumbers = random_mintPrice_generator.Next(10, 35)
-
-
-        Dim random_Chocolate_generator As New Random
-        Dim itmChoc As Decimal
-        itmChoc = random_mintPrice_generator.Next(70, 120)
-        Dim random_Gum_generator As New Random
-
-        Dim itmGum As Decimal
-        itmGum = random_mintPrice_generator.Next(135, 205)
-
 
         If Not CountsEntered(txtSellMints, txtSellChocolate, txtSellGum) Then Exit Sub 'empty box check
 
@@ -534,16 +505,13 @@ Public Class Form1
             itmMint_decimalnumbers = random_mintPrice_cent_generator.Next(0, 99)
 
             itmMint_wholenumbers = itmMint_wholenumbers + (itmMint_decimalnumbers * (0.01)) 'combine the whole number and the cents into one random price
-            Dim random_Chocolate_generator As New Random
             Dim itmChoc As Decimal
             itmChoc = random_mintPrice_generator.Next(70, 240)
-            Dim random_Chocolate_cent_generator As New Random
             Dim itmChoc_decimal As Decimal
             itmChoc_decimal = random_mintPrice_cent_generator.Next(0, 99)
 
             itmChoc = itmChoc + (itmChoc_decimal * (0.01)) 'combine the whole number and the cents into one random price
 
-            Dim random_Gum_generator As New Random
             Dim itmGum As Decimal
             itmGum = random_mintPrice_generator.Next(200, 450)
             Dim random_Gum_cent_generator As New Random
@@ -667,16 +635,13 @@ Public Class Form1
             itmMint_decimalnumbers = random_mintPrice_cent_generator.Next(0, 99)
 
             itmMint_wholenumbers = itmMint_wholenumbers + (itmMint_decimalnumbers * (0.01)) 'combine the whole number and the cents into one random price
-            Dim random_Chocolate_generator As New Random
             Dim itmChoc As Decimal
             itmChoc = random_mintPrice_generator.Next(70, 240)
-            Dim random_Chocolate_cent_generator As New Random
             Dim itmChoc_decimal As Decimal
             itmChoc_decimal = random_mintPrice_cent_generator.Next(0, 99)
 
             itmChoc = itmChoc + (itmChoc_decimal * (0.01)) 'combine the whole number and the cents into one random price
 
-            Dim random_Gum_generator As New Random
             Dim itmGum As Decimal
             itmGum = random_mintPrice_generator.Next(200, 450)
             Dim random_Gum_cent_generator As New Random
