@@ -111,13 +111,13 @@ Public Class Form1
         ' the bust below, so one visit in forty.
         intBusted = objBusted.Next(20, 60) 'This variable triggers an event based on randomness, it is read in the "bad things" part of the code
 
-        Dim Interest, interestRatePercent As Decimal 'variables for the interest rate
+        Dim interestRateHundredths, interestRatePercent As Decimal 'variables for the interest rate
 
         Dim interestRate As New Random 'creates a random value for the whole number part
         interestRatePercent = interestRate.Next(1, 4)
         Dim interestRateChance As New Random 'creates the hundredths part of the interest rate
-        Interest = interestRateChance.Next(1, 9)
-        interestRatePercent = interestRatePercent + (Interest * (0.01)) 'combine your two decimal places into one random percent
+        interestRateHundredths = interestRateChance.Next(1, 9)
+        interestRatePercent = interestRatePercent + (interestRateHundredths * (0.01)) 'combine your two decimal places into one random percent
         ' The bank handlers read this label back with Substring(0, 4). That works because the rate
         ' always has the form d.0d: the whole part is 1 to 3 and the hundredths 1 to 8, so it runs
         ' from 1.01 to 3.08. For example, 2 and 5 give "2.05%".
@@ -440,13 +440,13 @@ Public Class Form1
 
         intBusted = objBusted.Next(20, 60) 'This variable triggers an event based on randomness, it is read in the "bad things" part of the code
 
-        Dim Interest, interestRatePercent As Decimal 'variables for the interest rate
+        Dim interestRateHundredths, interestRatePercent As Decimal 'variables for the interest rate
 
         Dim interestRate As New Random 'creates a random value for the whole number part
         interestRatePercent = interestRate.Next(1, 4)
         Dim interestRateChance As New Random 'creates the hundredths part of the interest rate
-        Interest = interestRateChance.Next(1, 9)
-        interestRatePercent = interestRatePercent + (Interest * (0.01)) 'combine your two decimal places into one random percent
+        interestRateHundredths = interestRateChance.Next(1, 9)
+        interestRatePercent = interestRatePercent + (interestRateHundredths * (0.01)) 'combine your two decimal places into one random percent
         lblInterestRate.Text = interestRatePercent.ToString + "%" 'displays it to the user
 
         'how to handle random bad things.
@@ -571,13 +571,13 @@ Public Class Form1
 
         intBusted = objBusted.Next(20, 60) 'This variable triggers an event based on randomness, it is read in the "bad things" part of the code
 
-        Dim Interest, interestRatePercent As Decimal 'variables for the interest rate
+        Dim interestRateHundredths, interestRatePercent As Decimal 'variables for the interest rate
 
         Dim interestRate As New Random 'creates a random value for the whole number part
         interestRatePercent = interestRate.Next(1, 4)
         Dim interestRateChance As New Random 'creates the hundredths part of the interest rate
-        Interest = interestRateChance.Next(1, 9)
-        interestRatePercent = interestRatePercent + (Interest * (0.01)) 'combine your two decimal places into one random percent
+        interestRateHundredths = interestRateChance.Next(1, 9)
+        interestRatePercent = interestRatePercent + (interestRateHundredths * (0.01)) 'combine your two decimal places into one random percent
         lblInterestRate.Text = interestRatePercent.ToString + "%" 'displays it to the user
 
         'how to handle random bad things.
@@ -676,7 +676,7 @@ Public Class Form1
         Dim strInterestRate As String
 
         'interest rate as a number
-        Dim intInterestRate As Decimal
+        Dim decInterestRate As Decimal
 
         'empty box check
         If Not IsNumeric(txtDeposit.Text) Then
@@ -694,15 +694,15 @@ Public Class Form1
             strInterestRate = lblInterestRate.Text
             ' The rate label reads like "2.05%". Its first four characters give 2.05, and the 0.01
             ' factor below turns that into 0.0205.
-            intInterestRate = strInterestRate.Substring(0, 4)
-            intInterestRate = intInterestRate * 0.01
+            decInterestRate = strInterestRate.Substring(0, 4)
+            decInterestRate = decInterestRate * 0.01
 
             'updates balances
             decBankBalance = decBankBalance + CDec(txtDeposit.Text)
             ' The days left when interest starts: each deposit's days left, weighted by its amount.
             If decBankBalance > 0 Then intInterestDays = (intInterestDays * (decBankBalance - CDec(txtDeposit.Text)) + intDays * CDec(txtDeposit.Text)) / decBankBalance
             ' Accrues rate times deposit; for example, 200 at 2.05% adds 4.10.
-            decInterestMoney = decInterestMoney + (intInterestRate * CDec(txtDeposit.Text))
+            decInterestMoney = decInterestMoney + (decInterestRate * CDec(txtDeposit.Text))
 
             decCash = decCash - CDec(txtDeposit.Text)
             'displays results
@@ -719,7 +719,7 @@ Public Class Form1
 
         ' account variables to gather data
 
-        Dim Amount, intInterestRate, TempstorageCash As Decimal
+        Dim InterestEarned, decInterestRate, WithdrawAmount As Decimal
         Dim strInterestRate As String
 
 
@@ -737,22 +737,22 @@ Public Class Form1
 
             lblDebt.Text = decDebt.ToString("C")
 
-            TempstorageCash = txtWithdraw.Text
+            WithdrawAmount = txtWithdraw.Text
             strInterestRate = lblInterestRate.Text
-            intInterestRate = strInterestRate.Substring(0, 4)
-            intInterestRate = intInterestRate * 0.01
+            decInterestRate = strInterestRate.Substring(0, 4)
+            decInterestRate = decInterestRate * 0.01
             ' Interest is amount × (days since the deposit) × rate. Deposited with 30 days left and
             ' withdrawn with 20 left, 100 at 2.05% pays 100 × 10 × 0.0205 = 20.50 on top of the 100.
             ' It uses the rate shown now, not the one at deposit time.
-            decCash = (TempstorageCash * (intInterestDays - intDays) * intInterestRate) + TempstorageCash + decCash ' interest is paid for every day since the deposit
+            decCash = (WithdrawAmount * (intInterestDays - intDays) * decInterestRate) + WithdrawAmount + decCash ' interest is paid for every day since the deposit
 
             ' interest earned
-            Amount = TempstorageCash * (intInterestDays - intDays) * intInterestRate
+            InterestEarned = WithdrawAmount * (intInterestDays - intDays) * decInterestRate
 
-            MessageBox.Show("You have earned " + Amount.ToString("c") + " in interest", "Interest")
+            MessageBox.Show("You have earned " + InterestEarned.ToString("c") + " in interest", "Interest")
 
             'subtracts the withdrawal from the bank balance
-            decBankBalance = decBankBalance - TempstorageCash
+            decBankBalance = decBankBalance - WithdrawAmount
 
             ' displays dollar values
 
